@@ -73,6 +73,22 @@ Partial Class SettingsDialog
         Me.GroupBox_Queue.TabStop = False
         Me.GroupBox_Queue.Text = "Queue time"
         '
+        'TrackBar_Queue
+        '
+        Me.TrackBar_Queue.BackColor = System.Drawing.SystemColors.ControlLightLight
+        Me.TrackBar_Queue.LargeChange = 100
+        Me.TrackBar_Queue.Location = New System.Drawing.Point(6, 46)
+        Me.TrackBar_Queue.Margin = New System.Windows.Forms.Padding(0)
+        Me.TrackBar_Queue.Maximum = 1000
+        Me.TrackBar_Queue.Minimum = 100
+        Me.TrackBar_Queue.Name = "TrackBar_Queue"
+        Me.TrackBar_Queue.Size = New System.Drawing.Size(178, 45)
+        Me.TrackBar_Queue.SmallChange = 50
+        Me.TrackBar_Queue.TabIndex = 3
+        Me.TrackBar_Queue.TickFrequency = 100
+        Me.TrackBar_Queue.TickStyle = System.Windows.Forms.TickStyle.TopLeft
+        Me.TrackBar_Queue.Value = 100
+        '
         'NumericUpDown_Queue
         '
         Me.NumericUpDown_Queue.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -96,22 +112,6 @@ Partial Class SettingsDialog
         Me.Label_QueueMsec.TabIndex = 2
         Me.Label_QueueMsec.Text = "msec (100 - 1000)"
         '
-        'TrackBar_Queue
-        '
-        Me.TrackBar_Queue.BackColor = System.Drawing.SystemColors.ControlLightLight
-        Me.TrackBar_Queue.LargeChange = 100
-        Me.TrackBar_Queue.Location = New System.Drawing.Point(6, 46)
-        Me.TrackBar_Queue.Margin = New System.Windows.Forms.Padding(0)
-        Me.TrackBar_Queue.Maximum = 1000
-        Me.TrackBar_Queue.Minimum = 100
-        Me.TrackBar_Queue.Name = "TrackBar_Queue"
-        Me.TrackBar_Queue.Size = New System.Drawing.Size(178, 45)
-        Me.TrackBar_Queue.SmallChange = 50
-        Me.TrackBar_Queue.TabIndex = 3
-        Me.TrackBar_Queue.TickFrequency = 100
-        Me.TrackBar_Queue.TickStyle = System.Windows.Forms.TickStyle.TopLeft
-        Me.TrackBar_Queue.Value = 100
-        '
         'GroupBox_Interval
         '
         Me.GroupBox_Interval.Controls.Add(Me.NumericUpDown_Interval)
@@ -123,19 +123,6 @@ Partial Class SettingsDialog
         Me.GroupBox_Interval.TabIndex = 8
         Me.GroupBox_Interval.TabStop = False
         Me.GroupBox_Interval.Text = "Test interval"
-        '
-        'NumericUpDown_Interval
-        '
-        Me.NumericUpDown_Interval.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.NumericUpDown_Interval.Increment = New Decimal(New Integer() {10, 0, 0, 0})
-        Me.NumericUpDown_Interval.Location = New System.Drawing.Point(10, 20)
-        Me.NumericUpDown_Interval.Maximum = New Decimal(New Integer() {3600, 0, 0, 0})
-        Me.NumericUpDown_Interval.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
-        Me.NumericUpDown_Interval.Name = "NumericUpDown_Interval"
-        Me.NumericUpDown_Interval.Size = New System.Drawing.Size(56, 21)
-        Me.NumericUpDown_Interval.TabIndex = 1
-        Me.NumericUpDown_Interval.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
-        Me.NumericUpDown_Interval.Value = New Decimal(New Integer() {20, 0, 0, 0})
         '
         'TrackBar_Interval
         '
@@ -152,6 +139,19 @@ Partial Class SettingsDialog
         Me.TrackBar_Interval.TickFrequency = 200
         Me.TrackBar_Interval.TickStyle = System.Windows.Forms.TickStyle.TopLeft
         Me.TrackBar_Interval.Value = 20
+        '
+        'NumericUpDown_Interval
+        '
+        Me.NumericUpDown_Interval.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.NumericUpDown_Interval.Increment = New Decimal(New Integer() {10, 0, 0, 0})
+        Me.NumericUpDown_Interval.Location = New System.Drawing.Point(10, 20)
+        Me.NumericUpDown_Interval.Maximum = New Decimal(New Integer() {3600, 0, 0, 0})
+        Me.NumericUpDown_Interval.Minimum = New Decimal(New Integer() {10, 0, 0, 0})
+        Me.NumericUpDown_Interval.Name = "NumericUpDown_Interval"
+        Me.NumericUpDown_Interval.Size = New System.Drawing.Size(56, 21)
+        Me.NumericUpDown_Interval.TabIndex = 1
+        Me.NumericUpDown_Interval.TextAlign = System.Windows.Forms.HorizontalAlignment.Center
+        Me.NumericUpDown_Interval.Value = New Decimal(New Integer() {20, 0, 0, 0})
         '
         'Label_IntervalSec
         '
