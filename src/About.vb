@@ -20,15 +20,15 @@ Public NotInheritable Class About
         Me.Opacity = 1
         ' With no language font, the designer's Arial fonts stay.
         If Not String.IsNullOrEmpty(MainOneLang.FONT_FAMILY) Then
-            For Each Container As Control In ChildControls.GetChildControl(Me)
+            For Each ctrl As Control In ChildControls.GetChildControl(Me)
                 Select Case True
-                    Case Container Is Me.Label_ProductName
-                        Container.Font = New System.Drawing.Font(MainOneLang.FONT_FAMILY, 14, FontStyle.Regular)
-                    Case Container Is Me.Label_Version
-                        Container.Font = New System.Drawing.Font(MainOneLang.FONT_FAMILY, 12, FontStyle.Regular)
+                    Case ctrl Is Me.Label_ProductName
+                        ctrl.Font = New System.Drawing.Font(MainOneLang.FONT_FAMILY, 14, FontStyle.Regular)
+                    Case ctrl Is Me.Label_Version
+                        ctrl.Font = New System.Drawing.Font(MainOneLang.FONT_FAMILY, 12, FontStyle.Regular)
                     ' All other returned controls get 9 point, as in the designer.
                     Case Else
-                        Container.Font = New System.Drawing.Font(MainOneLang.FONT_FAMILY, 9, FontStyle.Regular)
+                        ctrl.Font = New System.Drawing.Font(MainOneLang.FONT_FAMILY, 9, FontStyle.Regular)
                 End Select
             Next
         End If
